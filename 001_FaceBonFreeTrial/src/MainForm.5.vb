@@ -371,7 +371,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub ButtonAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAbout.Click
+    Private Sub ButtonAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAbout.Click, PictureBoxLogo.Click
         Dim AboutForm As New AboutForm()
 
         AboutForm.Enabled = True
@@ -636,6 +636,97 @@ Partial Public Class MainForm
     Private Sub TrackBarSkinLevel_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrackBarSkinLevel.ValueChanged
         LabelSkin.Text = ComponentResources.GetString("LabelSkin.Text") & TrackBarSkinLevel.Value
         ButtonApply.BackColor = Color.DarkGoldenrod
+    End Sub
+
+    Private Sub TrackBarFilter_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrackBarFilter.ValueChanged, TrackBarSharp.ValueChanged, TrackBarWhiteBalance.ValueChanged
+        LabelFilter.Text = ComponentResources.GetString("LabelFilter.Text") & TrackBarFilter.Value
+        LabelSharp.Text = ComponentResources.GetString("LabelSharp.Text") & TrackBarSharp.Value
+        LabelWhiteBalance.Text = ComponentResources.GetString("LabelWhiteBalance.Text") & TrackBarWhiteBalance.Value
+        ButtonApply.BackColor = Color.DarkGoldenrod
+    End Sub
+
+    Private Sub CheckBoxCleanPoint_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxCleanPoint.CheckedChanged, CheckBoxCleanHighLight.CheckedChanged, CheckBoxKeepPore.CheckedChanged
+        ButtonApply.BackColor = Color.DarkGoldenrod
+    End Sub
+
+    ''' <summary>
+    ''' The trial's "buy the full version" link and the ad show the purchase prompt.
+    ''' </summary>
+    Private Sub Label1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label1.Click, PictureBoxAD.Click
+        Dim Buy As New Buy
+        Buy.ShowDialog(Me)
+        Buy.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' Zoom steps in percent of the processed image. The current step is read back from
+    ''' LabelZoom, which OpenImage, ButtonApply_Click and LabelZoom_Click set to "100%".
+    ''' </summary>
+    Private ReadOnly ZoomScale() As Integer = {10, 25, 50, 75, 100, 150, 200, 300, 400}
+
+    Private Sub ZoomOut() Handles ButtonZoomOut.Click
+        ZoomStep(-1)
+    End Sub
+
+    Private Sub ZoomIn() Handles ButtonZoomIn.Click
+        ZoomStep(1)
+    End Sub
+
+    Private Sub LabelZoom_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LabelZoom.Click
+        LabelZoom.Text = "100%"
+        ZoomStep(0)
+    End Sub
+
+    ''' <summary>
+    ''' Moves Steps along ZoomScale and sizes PictureBoxMain to match. A button is disabled at its
+    ''' end of the scale, so ZoomOut always either shrinks the box or disables its button.
+    ''' </summary>
+    Private Sub ZoomStep(ByVal Steps As Integer)
+        Dim i As Integer = Array.IndexOf(ZoomScale, CInt(Val(LabelZoom.Text))) + Steps
+        PictureBoxMain.Width = CInt(P_image.ImageOut.Width * ZoomScale(i) / 100)
+        PictureBoxMain.Height = CInt(P_image.ImageOut.Height * ZoomScale(i) / 100)
+        LabelZoom.Text = ZoomScale(i) & "%"
+        ButtonZoomOut.Enabled = i > 0
+        ButtonZoomIn.Enabled = i < ZoomScale.Length - 1
+    End Sub
+
+    ''' <summary>
+    ''' Saves the processed result. Apply runs first when it has not run since the photo was
+    ''' opened, so what is written is always within the trial's 640-pixel bound.
+    ''' </summary>
+    Private Sub ButtonSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSave.Click
+        If Not P_image.AfterEffect Then ButtonApply_Click(sender, e)
+        If SaveFilePath <> "" Then SaveFileDialog.InitialDirectory = SaveFilePath
+        If SaveFileDialog.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
+
+        Dim FileName As String = SaveFileDialog.FileName
+        Dim FileExt As String = LCase(GetFileNameInfo(FileName).FileExt)
+        Dim SaveOption As New SaveOptionFrom
+        ' Only JPEG asks for a quality.
+        If FileExt = "jpg" Or FileExt = "jpeg" Then SaveOption.FileType = 1
+        If SaveOption.ShowDialog(Me) = DialogResult.OK Then
+            Try
+                If SaveOption.CheckBoxSaveExif.Checked Then
+                    For Each Item As PropertyItem In P_image.PropertyItems
+                        If Item IsNot Nothing Then P_image.ImageOut.SetPropertyItem(Item)
+                    Next
+                End If
+                Select Case FileExt
+                    Case "jpg", "jpeg"
+                        Dim Params As New EncoderParameters(1)
+                        Params.Param(0) = New EncoderParameter(Encoder.Quality, CLng(SaveOption.TrackBar1.Value))
+                        P_image.ImageOut.Save(FileName, Array.Find(ImageCodecInfo.GetImageEncoders(), Function(c) c.FormatID = ImageFormat.Jpeg.Guid), Params)
+                    Case "bmp" : P_image.ImageOut.Save(FileName, ImageFormat.Bmp)
+                    Case "gif" : P_image.ImageOut.Save(FileName, ImageFormat.Gif)
+                    Case "tif", "tiff" : P_image.ImageOut.Save(FileName, ImageFormat.Tiff)
+                    Case Else : P_image.ImageOut.Save(FileName, ImageFormat.Png)
+                End Select
+                SaveFilePath = GetFileNameInfo(FileName).Path
+            Catch ex As Exception
+                MessageBox.Show(UIResMgr.GetString("FileSaveError") & FileName, UIResMgr.GetString("T_Error"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End Try
+        End If
+        SaveOption.Dispose()
     End Sub
 
 End Class

@@ -31,7 +31,7 @@ Namespace DalleRo
             Try
                 Dim RetVal As Object
                 Dim appKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser
-                appKey = appKey.OpenSubKey("Software\\" & "Face-Bon Free Trial" & "\\" & Section)
+                appKey = appKey.OpenSubKey("Software\" & "Face-Bon Free Trial" & "\" & Section)
                 RetVal = appKey.GetValue(Key, DefaultValue)
                 Return RetVal
             Catch
