@@ -35,7 +35,7 @@ Public Class MainFormTests
         Return Form
     End Function
 
-    Private Shared Function Find(ByVal Form As Form, ByVal Name As String) As Object
+    Friend Shared Function Find(ByVal Form As Form, ByVal Name As String) As Object
         Return Form.Controls.Find(Name, True)(0)
     End Function
 
@@ -74,6 +74,165 @@ Public Class MainFormTests
             Assert.Equal(1, Find(Form, "ComboBoxResize").SelectedIndex)
             Assert.True(Find(Form, "ButtonSave").Enabled)
             Assert.Equal(New Size(800, 600), Find(Form, "PictureBoxMain").Image.Size)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ApplySmoothsTheSkinWithinTheTrialBound()
+        Using Form = Open(Photo(800, 600))
+            Find(Form, "ButtonApply").PerformClick()
+            Dim Result As T_Image = Image(Form)
+            Assert.True(Result.AfterEffect)
+            Assert.Equal(New Size(640, 480), Result.ImageOut.Size)
+            Assert.Same(Result.ImageOut, Find(Form, "PictureBoxMain").Image)
+            Assert.InRange(Roughness(Result.ImageOut), 0, Roughness(Result.ImageSourceSmall) / 2)
+            Assert.Equal(Color.FromArgb(51, 77, 77).ToArgb(), Find(Form, "ButtonApply").BackColor.ToArgb())
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Mean difference in luma between horizontal neighbours: noise makes it large, smoothing small.
+    ''' </summary>
+    Private Shared Function Roughness(ByVal Picture As Bitmap) As Double
+        Dim Sum As Double
+        For x As Integer = 100 To 199
+            For y As Integer = 100 To 199
+                Sum += Math.Abs(ColorRGBToYUV(Picture.GetPixel(x, y)).Y - ColorRGBToYUV(Picture.GetPixel(x + 1, y)).Y)
+            Next
+        Next
+        Return Sum / 10000
+    End Function
+
+    <Fact>
+    Public Sub RotateTurnsThePictureAndItsChoices()
+        Using Form = Open(Photo(300, 200))
+            Find(Form, "ButtonRotateR").PerformClick()
+            Assert.Equal(New Size(200, 300), Find(Form, "PictureBoxMain").Image.Size)
+            Assert.Equal(New Size(200, 300), Find(Form, "PictureBoxMain").Size)
+            Assert.EndsWith("(200x300)", Find(Form, "ComboBoxResize").Items(0))
+            Find(Form, "ButtonRotateL").PerformClick()
+            Assert.Equal(New Size(300, 200), Image(Form).ImageSource.Size)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ResizeChoicePastTheTrialLimitShowsBuyAndSnapsBack()
+        Using Form = Open(Photo(1700, 1000))
+            Dim Combo As ComboBox = Find(Form, "ComboBoxResize")
+            Assert.Equal({"Buy"}, Answering(Sub(Dialog) Dialog.Close(), Sub() Combo.SelectedIndex = 0))
+            Assert.Equal(3, Combo.SelectedIndex)
+            Assert.Empty(Answering(Sub(Dialog) Dialog.Close(), Sub() Combo.SelectedIndex = 4))
+            Assert.Equal(4, Combo.SelectedIndex)
+            ' Opening zoomed the view out until the photo fits the panel on one side.
+            Dim View As Control = Find(Form, "PictureBoxMain"), Panel As Control = Find(Form, "Panel1")
+            Assert.NotEqual("100%", Find(Form, "LabelZoom").Text)
+            Assert.True(View.Width <= Panel.Width Or View.Height <= Panel.Height)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ZoomStepsToTheEndsAndTheLabelReturnsTo100()
+        Using Form = Open(Photo(300, 200))
+            Dim View As Control = Find(Form, "PictureBoxMain"), Label As Control = Find(Form, "LabelZoom")
+            Dim ZoomOut As Button = Find(Form, "ButtonZoomOut"), ZoomIn As Button = Find(Form, "ButtonZoomIn")
+            ZoomOut.PerformClick()
+            Assert.Equal({"75%", "225x150"}, {Label.Text, View.Width & "x" & View.Height})
+            While ZoomOut.Enabled
+                ZoomOut.PerformClick()
+            End While
+            Assert.Equal({"10%", "30x20"}, {Label.Text, View.Width & "x" & View.Height})
+            Assert.True(ZoomIn.Enabled)
+            Run(Label, "OnClick", EventArgs.Empty)
+            Assert.Equal({"100%", "300x200"}, {Label.Text, View.Width & "x" & View.Height})
+            Assert.True(ZoomOut.Enabled And ZoomIn.Enabled)
+            While ZoomIn.Enabled
+                ZoomIn.PerformClick()
+            End While
+            Assert.Equal({"400%", "1200x800"}, {Label.Text, View.Width & "x" & View.Height})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SaveAppliesFirstAndWritesTheChosenFormat()
+        Using Form = Open(Photo(800, 600))
+            For Each Target As String In {Path.GetTempFileName() & ".jpg", Path.GetTempFileName() & ".png"}
+                Dim Quality As Boolean
+                Answering(Sub(Dialog)
+                              If TypeOf Dialog Is SaveOptionFrom Then
+                                  Quality = Find(Dialog, "GroupBoxJpg").Visible
+                                  Dialog.DialogResult = DialogResult.OK
+                              Else
+                                  Dialog.Controls.OfType(Of ComboBox)().First(Function(C) C.DropDownStyle = ComboBoxStyle.DropDown).Text = Target
+                                  Dialog.Controls.OfType(Of Button)().First(Function(B) B.Text = "Save").PerformClick()
+                              End If
+                          End Sub, AddressOf Find(Form, "ButtonSave").PerformClick)
+                Using Saved As Image = Bitmap.FromFile(Target)
+                    Assert.Equal(New Size(640, 480), Saved.Size)
+                    Assert.Equal(Target.EndsWith(".jpg"), Saved.RawFormat.Equals(ImageFormat.Jpeg))
+                    Assert.Equal(Target.EndsWith(".jpg"), Quality)
+                End Using
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SettingsShowTheirValuesAndMarkApply()
+        Using Form As New MainForm
+            Dim Apply As Button = Find(Form, "ButtonApply")
+            For Each Setting As String In {"Filter", "Sharp", "WhiteBalance"}
+                Apply.BackColor = Color.Black
+                Find(Form, "TrackBar" & Setting).Value = 1
+                Assert.EndsWith(": 1", Find(Form, "Label" & Setting).Text)
+                Assert.Equal(Color.DarkGoldenrod, Apply.BackColor)
+            Next
+            For Each Setting As String In {"CleanPoint", "CleanHighLight", "KeepPore"}
+                Apply.BackColor = Color.Black
+                Find(Form, "CheckBox" & Setting).Checked = True
+                Assert.Equal(Color.DarkGoldenrod, Apply.BackColor)
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ResizeChoicesFollowTheTrialThresholds()
+        Using Form As New MainForm
+            For Each Choice In {({400, 300}, "o"), ({401, 300}, "oo"), ({641, 100}, "xoo"), ({100, 1281}, "xxoo"), ({1601, 10}, "xxxoo"), ({2561, 10}, "xxxxoo")}
+                Dim FileName As String = Path.GetTempFileName()
+                Dim Picture As New Bitmap(Choice.Item1(0), Choice.Item1(1))
+                Picture.Save(FileName, ImageFormat.Png)
+                Run(Form, "OpenFile", FileName)
+                Run(Form, "SetComboBoxResize")
+                Dim Combo As ComboBox = Find(Form, "ComboBoxResize")
+                Assert.Equal(Choice.Item2, String.Concat(Combo.Items.Cast(Of String).Select(Function(Item) If(Item.EndsWith("(full version only)"), "x", "o"))))
+                Assert.Equal(Math.Max(Combo.Items.Count - 2, 0), Combo.SelectedIndex)
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ArrayFilterSmoothsKeepsEdgesAndCleansSpotsWhenAsked()
+        Using Form As New MainForm
+            Dim Rnd As New Random(1)
+            Dim Skin(39, 39) As Double
+            For x As Integer = 0 To 39
+                For y As Integer = 0 To 39
+                    Skin(x, y) = If(x < 20, 100, 200) + Rnd.Next(-4, 5)
+                Next
+            Next
+            Dim Smooth As Double(,) = Run(Form, "ArrayFilter", Skin.Clone(), 1, 1, 30, 0, False, False, 0)
+            Assert.InRange(Smooth(10, 10), 97, 103)
+            Assert.InRange(Smooth(30, 30), 197, 203)
+            Assert.InRange(Smooth(20, 10) - Smooth(19, 10), 80, 120)
+
+            Dim Spot(11, 11) As Double
+            For x As Integer = 0 To 11
+                For y As Integer = 0 To 11
+                    Spot(x, y) = 120
+                Next
+            Next
+            Spot(6, 6) = 60
+            Assert.InRange(CDbl(Run(Form, "ArrayFilter", Spot.Clone(), 0, 0, 30, 0, False, False, 0)(6, 6)), 55, 65)
+            Assert.InRange(Math.Abs(CDbl(Run(Form, "ArrayFilter", Spot.Clone(), 0, 0, 30, 0, True, False, 0)(6, 6))), 115, 125)
         End Using
     End Sub
 
