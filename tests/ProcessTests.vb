@@ -21,14 +21,14 @@ Public Class ProcessTests
     ''' </summary>
     <Fact>
     Public Sub ExitShowsInfoAndBuyThenStoresTheWindow()
-        Dim Child As Process = Mono("FaceBonFreeTrial.Tests.exe", "777", "555")
+        Dim Child As Process = Mono("FaceBonFreeTrial.Tests.exe", "1001", "751")
         Assert.Equal("FormInfo Buy", Child.StandardOutput.ReadToEnd().Trim())
         Assert.Equal(0, Child.ExitCode)
-        Assert.Equal(777, ReadRegistryKey("UISetting", "WindowWidth"))
-        Assert.Equal(555, ReadRegistryKey("UISetting", "WindowHeight"))
+        Assert.Equal(1001, ReadRegistryKey("UISetting", "WindowWidth"))
+        Assert.Equal(751, ReadRegistryKey("UISetting", "WindowHeight"))
         Assert.Equal(2, ReadRegistryKey("UISetting", "WindowState"))
         Using Form As New MainForm
-            Assert.Equal(New Size(777, 555), Form.Size)
+            Assert.Equal(New Size(1001, 751), Form.Size)
         End Using
     End Sub
 

@@ -13,10 +13,6 @@ Partial Public Class StartForm
     Public Sub New(ByVal OpenFileNames() As String)
         MyBase.New()
 
-        '這個呼叫是 Windows Form 設計工具所必須的。
-        InitializeComponent()
-
-        '在 InitializeComponent() 呼叫之後加入任何初始設定
         CMDOpenFileNames = OpenFileNames
 
         If CMDOpenFileNames.Length > 0 Then
@@ -55,6 +51,9 @@ Partial Public Class StartForm
             End Try
         End If
 
+        ' This runs once the UI culture is set, so the splash reads in the chosen language.
+        '這個呼叫是 Windows Form 設計工具所必須的。
+        InitializeComponent()
     End Sub
 
     Private Sub StartForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
