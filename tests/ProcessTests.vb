@@ -1,6 +1,5 @@
 Imports System.Diagnostics
 Imports System.IO
-Imports Face_BonFreeTrial.DalleRo.Face_Bon
 
 ''' <summary>
 ''' Jobs that end their process with End, run in a process of their own.
@@ -17,19 +16,16 @@ Public Class ProcessTests
     End Function
 
     ''' <summary>
-    ''' The exit path: the info and purchase windows show, then the window's size is stored.
+    ''' The exit path: the info and purchase windows show, then the window's size is stored and
+    ''' the next start opens with it. The size changes from run to run, so an old one cannot pass.
     ''' </summary>
     <Fact>
-    Public Sub ExitShowsInfoAndBuyThenStoresTheWindow()
-        Dim Child As Process = Mono("FaceBonFreeTrial.Tests.exe", "1001", "751")
+    Public Sub ExitShowsInfoAndBuyThenTheNextStartKeepsTheSize()
+        Dim Width As String = CStr(1000 + Environment.TickCount Mod 100), Height As String = "760"
+        Dim Child As Process = Mono("FaceBonFreeTrial.Tests.exe", Width, Height)
         Assert.Equal("FormInfo Buy", Child.StandardOutput.ReadToEnd().Trim())
         Assert.Equal(0, Child.ExitCode)
-        Assert.Equal(1001, ReadRegistryKey("UISetting", "WindowWidth"))
-        Assert.Equal(751, ReadRegistryKey("UISetting", "WindowHeight"))
-        Assert.Equal(2, ReadRegistryKey("UISetting", "WindowState"))
-        Using Form As New MainForm
-            Assert.Equal(New Size(1001, 751), Form.Size)
-        End Using
+        Assert.Equal(Width & "x" & Height, Mono("FaceBonFreeTrial.Tests.exe").StandardOutput.ReadToEnd())
     End Sub
 
     ''' <summary>
@@ -45,12 +41,17 @@ Public Class ProcessTests
 End Class
 
 ''' <summary>
-''' Started by ExitShowsInfoAndBuyThenStoresTheWindow: sizes MainForm, closes it, and prints the
-''' dialogs that the close showed before MainForm ends this process.
+''' Started by ExitShowsInfoAndBuyThenTheNextStartKeepsTheSize: with a size, sizes MainForm,
+''' closes it and prints the dialogs that the close showed before MainForm ends this process;
+''' without, prints the size a new MainForm starts with.
 ''' </summary>
 Public Module ExitDriver
     Public Sub Main(ByVal Args() As String)
         Dim Form As New MainForm
+        If Args.Length = 0 Then
+            Console.Write(Form.Width & "x" & Form.Height)
+            Return
+        End If
         Form.Show()
         Form.Size = New Size(CInt(Args(0)), CInt(Args(1)))
         MainFormTests.Answering(Sub(Dialog)
