@@ -11,7 +11,7 @@ Public Class MainFormTests
     ''' <summary>
     ''' A noisy skin-toned photo of the given size, saved in the temporary folder.
     ''' </summary>
-    Friend Shared Function Photo(ByVal Width As Integer, ByVal Height As Integer) As String
+    Private Shared Function Photo(ByVal Width As Integer, ByVal Height As Integer) As String
         Dim Bmp As New Bitmap(Width, Height)
         Dim Rnd As New Random(1)
         For x As Integer = 0 To Width - 1
