@@ -9,9 +9,9 @@ Imports Face_BonFreeTrial.DalleRo.Face_Bon
 Public Class MainFormTests
 
     ''' <summary>
-    ''' A noisy skin-toned photo of the given size, saved in the temporary folder.
+    ''' A noisy skin-toned photo of the given size, saved in the temporary folder as JPEG or PNG.
     ''' </summary>
-    Private Shared Function Photo(ByVal Width As Integer, ByVal Height As Integer) As String
+    Private Shared Function Photo(ByVal Width As Integer, ByVal Height As Integer, Optional ByVal Format As String = "jpg") As String
         Dim Bmp As New Bitmap(Width, Height)
         Dim Rnd As New Random(1)
         For x As Integer = 0 To Width - 1
@@ -19,8 +19,8 @@ Public Class MainFormTests
                 Bmp.SetPixel(x, y, Color.FromArgb(200 + Rnd.Next(-30, 30), 150 + Rnd.Next(-30, 30), 130 + Rnd.Next(-30, 30)))
             Next
         Next
-        Dim FileName As String = Path.Combine(Path.GetTempPath(), "photo" & Width & "x" & Height & ".jpg")
-        Bmp.Save(FileName, ImageFormat.Jpeg)
+        Dim FileName As String = Path.Combine(Path.GetTempPath(), "photo" & Width & "x" & Height & "." & Format)
+        Bmp.Save(FileName, If(Format = "png", ImageFormat.Png, ImageFormat.Jpeg))
         Return FileName
     End Function
 
@@ -69,7 +69,7 @@ Public Class MainFormTests
     <Fact>
     Public Sub OpenShowsThePhotoWithItsSettings()
         Using Form = Open(Photo(800, 600))
-            Assert.EndsWith("photo800x600.jpg  -  Face-Bon Free Trial", Form.Text)
+            Assert.Equal("photo800x600.jpg  -  Face-Bon Free Trial", Form.Text)
             Assert.Equal(3, Find(Form, "ComboBoxResize").Items.Count)
             Assert.Equal(1, Find(Form, "ComboBoxResize").SelectedIndex)
             Assert.True(Find(Form, "ButtonSave").Enabled)
@@ -154,12 +154,17 @@ Public Class MainFormTests
 
     <Fact>
     Public Sub SaveAppliesFirstAndWritesTheChosenFormat()
-        Using Form = Open(Photo(800, 600))
-            For Each Target As String In {Path.GetTempFileName() & ".jpg", Path.GetTempFileName() & ".png"}
+        ' A PNG opened under Mono carries property items that a new bitmap refuses.
+        ' The save dialog starts in the folder last saved to; Mono's dialog can hang when it closes
+        ' while still making thumbnails, so that folder is kept empty.
+        Dim Folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "saved")).FullName
+        Using Form = Open(Photo(800, 600, "png"))
+            For Each Target As String In {Path.Combine(Folder, "out.jpg"), Path.Combine(Folder, "out.png")}
                 Dim Quality As Boolean
                 Answering(Sub(Dialog)
                               If TypeOf Dialog Is SaveOptionFrom Then
                                   Quality = Find(Dialog, "GroupBoxJpg").Visible
+                                  Find(Dialog, "CheckBoxSaveExif").Checked = Quality
                                   Dialog.DialogResult = DialogResult.OK
                               Else
                                   Dialog.Controls.OfType(Of ComboBox)().First(Function(C) C.DropDownStyle = ComboBoxStyle.DropDown).Text = Target
@@ -171,6 +176,7 @@ Public Class MainFormTests
                     Assert.Equal(Target.EndsWith(".jpg"), Saved.RawFormat.Equals(ImageFormat.Jpeg))
                     Assert.Equal(Target.EndsWith(".jpg"), Quality)
                 End Using
+                File.Delete(Target)
             Next
         End Using
     End Sub

@@ -40,9 +40,11 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub GetFileNameInfoSplitsAtTheLastBackslashAndDot()
+    Public Sub GetFileNameInfoSplitsAtTheLastSeparatorAndDot()
         Dim Info As T_FileNameInfo = GetFileNameInfo("C:\pics\face.v1.jpg")
         Assert.Equal({"C:\pics", "face.v1", "jpg", "face.v1.jpg"}, {Info.Path, Info.FileName, Info.FileExt, Info.FileFullName})
+        Info = GetFileNameInfo("/home/me/pics/face.jpg")
+        Assert.Equal({"/home/me/pics", "face", "face.jpg"}, {Info.Path, Info.FileName, Info.FileFullName})
         Info = GetFileNameInfo("README")
         Assert.Equal({Nothing, "README", "", "README"}, {Info.Path, Info.FileName, Info.FileExt, Info.FileFullName})
     End Sub

@@ -708,7 +708,11 @@ Partial Public Class MainForm
             Try
                 If SaveOption.CheckBoxSaveExif.Checked Then
                     For Each Item As PropertyItem In P_image.PropertyItems
-                        If Item IsNot Nothing Then P_image.ImageOut.SetPropertyItem(Item)
+                        ' An item that the image refuses is skipped; the photo is still saved.
+                        Try
+                            If Item IsNot Nothing Then P_image.ImageOut.SetPropertyItem(Item)
+                        Catch
+                        End Try
                     Next
                 End If
                 Select Case FileExt

@@ -43,10 +43,10 @@ Namespace DalleRo
         Friend Function GetFileNameInfo(ByVal FileName As String) As T_FileNameInfo
             Dim i As Integer
             GetFileNameInfo.FileFullName = FileName
-            ' This scans from the end for the last backslash only, so forward slashes are not
-            ' treated as separators. With no backslash, Path stays Nothing.
+            ' This scans from the end for the last backslash or platform directory separator
+            ' ("/" under Mono on Linux). With no separator, Path stays Nothing.
             For i = Len(FileName) To 1 Step -1
-                If Mid(FileName, i, 1) = "\" Then
+                If Mid(FileName, i, 1) = "\" Or Mid(FileName, i, 1) = IO.Path.DirectorySeparatorChar Then
                     GetFileNameInfo.FileFullName = Mid(FileName, i + 1, Len(FileName) - i)
                     GetFileNameInfo.Path = Mid(FileName, 1, i - 1)
                     ' Setting i to 0 ends the loop, so the split happens at the last separator.
