@@ -156,8 +156,9 @@ Public Class MainFormTests
     Public Sub SaveAppliesFirstAndWritesTheChosenFormat()
         ' A PNG opened under Mono carries property items that a new bitmap refuses.
         ' The save dialog starts in the folder last saved to; Mono's dialog can hang when it closes
-        ' while still making thumbnails, so that folder is kept empty.
-        Dim Folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "saved")).FullName
+        ' while still making thumbnails, so that folder is a new one and is kept empty.
+        Dim Folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+        WriteRegistryKey("FilePath", "SaveFilePath", Folder)
         Using Form = Open(Photo(800, 600, "png"))
             For Each Target As String In {Path.Combine(Folder, "out.jpg"), Path.Combine(Folder, "out.png")}
                 Dim Quality As Boolean

@@ -11,7 +11,10 @@ Public Class ProcessTests
         Info.UseShellExecute = False
         Info.RedirectStandardOutput = True
         Dim Child As Process = Process.Start(Info)
-        Assert.True(Child.WaitForExit(60000))
+        ' A child left running would keep the test run from ending.
+        Dim Ended As Boolean = Child.WaitForExit(60000)
+        If Not Ended Then Child.Kill()
+        Assert.True(Ended)
         Return Child
     End Function
 
