@@ -257,7 +257,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub ButtonOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOpen.Click
-        OpenFileDialog.Filter = UIResMgr.GetString("OpenFileType") & "(*.BMP;*.JPG;*.JPEG;*.GIF;*.PNG;*.TIFF)|*.BMP;*.JPG;*.JPEG;*.GIF;*.png;*.tiff;*.tif"
+        OpenFileDialog.Filter = UIResMgr.GetString("OpenFileType") & "(*.BMP;*.JPG;*.JPEG;*.GIF;*.PNG;*.TIFF)|*.BMP;*.bmp;*.JPG;*.jpg;*.JPEG;*.jpeg;*.GIF;*.gif;*.PNG;*.png;*.TIFF;*.tiff;*.TIF;*.tif"
         ' InitialDirectory is set only once a folder has been remembered; otherwise the dialog
         ' picks its own start folder.
         If OpenFilePath <> "" And OpenFilePath IsNot Nothing Then
