@@ -700,7 +700,8 @@ Partial Public Class MainForm
         If SaveFileDialog.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
 
         Dim FileName As String = SaveFileDialog.FileName
-        Dim FileExt As String = LCase(GetFileNameInfo(FileName).FileExt)
+        Dim FileInfo As T_FileNameInfo = GetFileNameInfo(FileName)
+        Dim FileExt As String = LCase(FileInfo.FileExt)
         Dim SaveOption As New SaveOptionFrom
         ' Only JPEG asks for a quality.
         If FileExt = "jpg" Or FileExt = "jpeg" Then SaveOption.FileType = 1
@@ -725,7 +726,7 @@ Partial Public Class MainForm
                     Case "tif", "tiff" : P_image.ImageOut.Save(FileName, ImageFormat.Tiff)
                     Case Else : P_image.ImageOut.Save(FileName, ImageFormat.Png)
                 End Select
-                SaveFilePath = GetFileNameInfo(FileName).Path
+                SaveFilePath = FileInfo.Path
             Catch ex As Exception
                 MessageBox.Show(UIResMgr.GetString("FileSaveError") & FileName, UIResMgr.GetString("T_Error"), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
