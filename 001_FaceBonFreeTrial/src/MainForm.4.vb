@@ -130,7 +130,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub OpenFile(ByVal FileName As String)
-        ' FromFile keeps the file open until the bitmap is disposed. Working from a clone lets the
+        ' FromFile keeps the file open until the bitmap is disposed. Working from a copy lets the
         ' file go right away.
         Dim i As Bitmap = Bitmap.FromFile(FileName)
         Try
@@ -139,7 +139,7 @@ Partial Public Class MainForm
             ' This leaves a one-element array holding Nothing, not an empty array.
             ReDim P_image.PropertyItems(0)
         End Try
-        P_image.ImageOut = i.Clone
+        P_image.ImageOut = New Bitmap(i)
         i.Dispose()
         i = Nothing
         P_image.ImageSource = P_image.ImageOut
