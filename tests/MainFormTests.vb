@@ -87,6 +87,10 @@ Public Class MainFormTests
             Assert.Same(Result.ImageOut, Find(Form, "PictureBoxMain").Image)
             Assert.InRange(Roughness(Result.ImageOut), 0, Roughness(Result.ImageSourceSmall) / 2)
             Assert.Equal(Color.FromArgb(51, 77, 77).ToArgb(), Find(Form, "ButtonApply").BackColor.ToArgb())
+
+            Find(Form, "TrackBarSharp").Value = 10
+            Find(Form, "ButtonApply").PerformClick()
+            Assert.InRange(Roughness(Image(Form).ImageOut), Roughness(Result.ImageOut) * 2, 255)
         End Using
     End Sub
 

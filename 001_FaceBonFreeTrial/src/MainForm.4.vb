@@ -307,9 +307,9 @@ Partial Public Class MainForm
         ProgressBarView.Value = 0
         Me.Refresh()
 
-        ' The eighth argument, t_HightLightLevel (0), fills ArrayFilter's SharpLevel, so no
-        ' sharpening happens. CorrectSkinColorLevel becomes BlurLowLevel.
-        Array1 = ArrayFilter(Array1.Clone(), ImageProcess.FilterLevel, ImageProcess.BeginFilterLevel, ImageProcess.BlurLevel, CorrectSkinColorLevel, ImageProcess.CleanPoint, ImageProcess.CleanHighLight, t_HightLightLevel)
+        ' The eighth argument, ImageProcess.SharpLevel, fills ArrayFilter's SharpLevel.
+        ' CorrectSkinColorLevel becomes BlurLowLevel.
+        Array1 = ArrayFilter(Array1.Clone(), ImageProcess.FilterLevel, ImageProcess.BeginFilterLevel, ImageProcess.BlurLevel, CorrectSkinColorLevel, ImageProcess.CleanPoint, ImageProcess.CleanHighLight, ImageProcess.SharpLevel)
 
         LabelProcess.Text = UIResMgr.GetString("MainFormProcessing")
         Me.Refresh()

@@ -35,6 +35,7 @@ Partial Public Class MainForm
             g = Graphics.FromImage(BitMapTemp1)
             g.InterpolationMode = Drawing2D.InterpolationMode.Bilinear
             g.DrawImage(BitmapIn, 0, 0, IMWidth, IMHeight)
+            g.Dispose()
 
             Dim c1 As Color
             Dim BitMapSmall As New Bitmap(BitmapIn.Width, BitmapIn.Height)
@@ -43,6 +44,7 @@ Partial Public Class MainForm
             ' Upscaling the half-size copy back gives the low-pass version. Subtracting it from
             ' the input below leaves only the fine detail.
             g.DrawImage(BitMapTemp1, 0, 0, BitmapIn.Width, BitmapIn.Height)
+            g.Dispose()
 
             For i = 0 To P_Width
                 For j = 0 To P_Height
@@ -64,6 +66,8 @@ Partial Public Class MainForm
             g = Graphics.FromImage(BitMapSmall)
             g.InterpolationMode = Drawing2D.InterpolationMode.High
             g.DrawImage(BitMapTemp1, 0, 0, BitmapIn.Width, BitmapIn.Height)
+            g.Dispose()
+            BitMapTemp1.Dispose()
 
             For i = 0 To P_Width
                 For j = 0 To P_Height
@@ -82,6 +86,7 @@ Partial Public Class MainForm
                     BitmapIn.SetPixel(i, j, Color.FromArgb(lu(i, j), lv(i, j), L(i, j)))
                 Next j
             Next i
+            BitMapSmall.Dispose()
         End If
 
         ImageFilter = BitmapIn
@@ -483,7 +488,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub MainForm_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyUp
-        If (e.KeyCode = Keys.Decimal Or e.KeyCode = 191) And ButtonView.Enabled Then
+        If (e.KeyCode = Keys.Decimal Or e.KeyCode = Keys.NumPad5 Or e.KeyCode = 191) And ButtonView.Enabled Then
             ButtonView_KeyUp(sender, e)
         End If
     End Sub
@@ -530,7 +535,7 @@ Partial Public Class MainForm
         P_image.FilterLevel = TrackBarFilter.Value
         P_image.BeginFilterLevel = P_image.FilterLevel
         P_image.CleanPoint = False
-        P_image.SharpLevel = 0
+        P_image.SharpLevel = TrackBarSharp.Value
         P_image.CleanHighLight = False
 
         If CheckBoxKeepPore.Enabled Then

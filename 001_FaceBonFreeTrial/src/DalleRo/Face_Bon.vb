@@ -33,6 +33,7 @@ Namespace DalleRo
                 Dim appKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser
                 appKey = appKey.OpenSubKey("Software\" & "Face-Bon Free Trial" & "\" & Section)
                 RetVal = appKey.GetValue(Key, DefaultValue)
+                appKey.Close()
                 Return RetVal
             Catch
                 Return DefaultValue
@@ -148,6 +149,8 @@ Namespace DalleRo
             ' output is drawn at (100, 100). A smaller output crops the edges evenly.
             g.DrawImage(DirectCast(Image_In, Image), CSng((destImg.Width - Image_In.Width) / 2), CSng((destImg.Height - Image_In.Height) / 2))
             g.EndContainer(gs)
+            matrix.Dispose()
+            g.Dispose()
             Return destImg
         End Function
 
@@ -169,6 +172,7 @@ Namespace DalleRo
                 ' The whole image is drawn shifted by (-X1, -Y1) so that point (X1, Y1) lands at
                 ' the origin. Anything outside the new bitmap is clipped.
                 g.DrawImage(Image_In, 0 - X1, 0 - Y1, Image_In.Width, Image_In.Height)
+                g.Dispose()
                 CropImage = destImg
             Else
                 CropImage = Image_In
@@ -211,6 +215,7 @@ Namespace DalleRo
                 g = Graphics.FromImage(destImg)
                 g.InterpolationMode = Quality
                 g.DrawImage(ImageSource, 0, 0, mWidth, mHeight)
+                g.Dispose()
                 Return destImg
             Else
                 mHeight = Height
@@ -221,6 +226,7 @@ Namespace DalleRo
                 g = Graphics.FromImage(destImg)
                 g.InterpolationMode = Quality
                 g.DrawImage(ImageSource, 0, 0, mWidth, mHeight)
+                g.Dispose()
                 Return destImg
             End If
             ' ----------------------------------------------
