@@ -277,7 +277,6 @@ Partial Public Class MainForm
 
         Dim w0, h0, iw0, ih0 As Integer
         Dim t_Expose As Double '曝光调整
-        Dim t_HightLightLevel As Single '高光峰值
         Dim HightLight As Single '高光调整
         Dim CorrectSkinColorLevel As Integer
 
@@ -286,7 +285,6 @@ Partial Public Class MainForm
 
         w0 = bm_source.Width '工作空间
         h0 = bm_source.Height
-        t_HightLightLevel = 0
         CorrectSkinColorLevel = 0 '肤色补偿，
         If ImageProcess.KeepPore Then CorrectSkinColorLevel = 13
 
