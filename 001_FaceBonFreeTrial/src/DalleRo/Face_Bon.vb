@@ -14,9 +14,9 @@ Namespace DalleRo
             Dim appKey As Microsoft.Win32.RegistryKey
             ' A Nothing value writes nothing to the registry.
             If Value IsNot Nothing Then
-                If (Microsoft.Win32.Registry.CurrentUser.GetValue("Face-Bon Free Trial" & "\" & Section) = Nothing) Then
+                If (Microsoft.Win32.Registry.CurrentUser.GetValue(AppName & "\" & Section) = Nothing) Then
                     '创建当前程序使用的子项
-                    appKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\" & "Face-Bon Free Trial" & "\" & Section)
+                    appKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\" & AppName & "\" & Section)
                 End If
                 'Set value
                 appKey.SetValue(Key, Value)
@@ -31,7 +31,7 @@ Namespace DalleRo
             Try
                 Dim RetVal As Object
                 Dim appKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser
-                appKey = appKey.OpenSubKey("Software\" & "Face-Bon Free Trial" & "\" & Section)
+                appKey = appKey.OpenSubKey("Software\" & AppName & "\" & Section)
                 RetVal = appKey.GetValue(Key, DefaultValue)
                 appKey.Close()
                 Return RetVal
