@@ -134,7 +134,7 @@ Namespace DalleRo
         ' ##########################################
         Friend Function ImageMicroRotate(ByVal Image_In As Image, ByVal Out_Width As Integer, ByVal Out_Height As Integer, ByVal Degrees As Single) As Bitmap
             Dim destImg As Bitmap = New Bitmap(Out_Width, Out_Height)
-            Dim g As Graphics = Graphics.FromImage(DirectCast(destImg, Image))
+            Dim g As Graphics = Graphics.FromImage(destImg)
             Dim gs As Drawing2D.GraphicsContainer = g.BeginContainer()
             '修改旋转点，
             Dim matrix As Drawing2D.Matrix = g.Transform
@@ -147,7 +147,7 @@ Namespace DalleRo
             g.InterpolationMode = Drawing2D.InterpolationMode.HighQualityBicubic
             ' The input is centred in the output. For example, an 800x600 image in a 1000x800
             ' output is drawn at (100, 100). A smaller output crops the edges evenly.
-            g.DrawImage(DirectCast(Image_In, Image), CSng((destImg.Width - Image_In.Width) / 2), CSng((destImg.Height - Image_In.Height) / 2))
+            g.DrawImage(Image_In, CSng((destImg.Width - Image_In.Width) / 2), CSng((destImg.Height - Image_In.Height) / 2))
             g.EndContainer(gs)
             matrix.Dispose()
             g.Dispose()
@@ -191,13 +191,11 @@ Namespace DalleRo
         '# 返回值: (System.Drawing.Bitmap) 新图片，保持原图比例
         '##################################################
         Friend Function ImageResize(ByVal ImageSource As Bitmap, ByVal Width As Integer, ByVal Height As Integer, Optional ByVal ZoomIn As Boolean = False, Optional ByVal Quality As Drawing2D.InterpolationMode = Drawing2D.InterpolationMode.HighQualityBicubic) As Bitmap
-            Dim DestBitmap As Bitmap
             ' 先检查是否需要更改尺寸，如果不需要则返回原图片的副本
             If (ImageSource.Width <= Width) And (ImageSource.Height <= Height) And (Not ZoomIn) Then
                 ' This returns a clone, not the source, so the caller owns a separate bitmap on
                 ' this path as well.
-                DestBitmap = DirectCast(ImageSource.Clone, Bitmap)
-                Return DestBitmap
+                Return DirectCast(ImageSource.Clone, Bitmap)
             End If
             ' The axis that must shrink more by ratio sets the size and the other axis follows the
             ' aspect ratio. For example, 4000x3000 into 800x800 gives ratios 5 and 3.75, so the
