@@ -367,49 +367,49 @@ Namespace DalleRo
             Dim R, G, B As Double, var_1, var_2, delta As Double
             ' This reverses the hue step of ColorRGBToHLS, so H 60 gives 0. The lightness and
             ' saturation fields are scaled from 0 to 100 back to 0 to 1.
-            Dim L As Double = Color_In.H / 60 - 1
-            Dim S As Double = Color_In.L / 100
-            Dim H As Double = Color_In.S / 100
+            Dim H As Double = Color_In.H / 60 - 1
+            Dim L As Double = Color_In.L / 100
+            Dim S As Double = Color_In.S / 100
             ' Zero saturation gives a grey, with all channels equal to the lightness.
-            If H = 0 Then
-                R = S
-                G = S
-                B = S
+            If S = 0 Then
+                R = L
+                G = L
+                B = L
             Else
-                If S <= 0.5 Then
-                    var_2 = S * (1 - H)
+                If L <= 0.5 Then
+                    var_2 = L * (1 - S)
                 Else
-                    var_2 = S - H * (1 - S)
+                    var_2 = L - S * (1 - L)
                 End If
-                var_1 = 2 * S - var_2
+                var_1 = 2 * L - var_2
                 delta = var_1 - var_2
-                Select Case L
+                Select Case H
                     Case Is < 1
                         R = var_1
-                        If L < 0 Then
+                        If H < 0 Then
                             G = var_2
-                            B = G - (L * delta)
+                            B = G - (H * delta)
                         Else
                             B = var_2
-                            G = (L * delta) + B
+                            G = (H * delta) + B
                         End If
                     Case Is < 3
                         G = var_1
-                        If L < 2 Then
+                        If H < 2 Then
                             B = var_2
-                            R = B - (L - 2) * delta
+                            R = B - (H - 2) * delta
                         Else
                             R = var_2
-                            B = (L - 2) * delta + R
+                            B = (H - 2) * delta + R
                         End If
                     Case Else
                         B = var_1
-                        If L < 4 Then
+                        If H < 4 Then
                             R = var_2
-                            G = R - (L - 4) * delta
+                            G = R - (H - 4) * delta
                         Else
                             G = var_2
-                            R = (L - 4) * delta + G
+                            R = (H - 4) * delta + G
                         End If
                 End Select
             End If
