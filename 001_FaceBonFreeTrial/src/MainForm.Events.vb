@@ -422,9 +422,9 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub MainForm_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
-        ' Key code 191 is Keys.OemQuestion. While held, the original image is shown; the same keys
-        ' in MainForm_KeyUp switch back.
-        If (e.KeyCode = Keys.Decimal Or (e.KeyCode = Keys.NumPad5 And e.Control) Or e.KeyCode = 191) And ButtonView.Enabled Then
+        ' While one of these keys is held, the original image is shown; the same keys in
+        ' MainForm_KeyUp switch back.
+        If (e.KeyCode = Keys.Decimal Or (e.KeyCode = Keys.NumPad5 And e.Control) Or e.KeyCode = Keys.OemQuestion) And ButtonView.Enabled Then
             ButtonView_KeyDown(sender, e)
         End If
 
@@ -488,7 +488,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub MainForm_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyUp
-        If (e.KeyCode = Keys.Decimal Or e.KeyCode = Keys.NumPad5 Or e.KeyCode = 191) And ButtonView.Enabled Then
+        If (e.KeyCode = Keys.Decimal Or e.KeyCode = Keys.NumPad5 Or e.KeyCode = Keys.OemQuestion) And ButtonView.Enabled Then
             ButtonView_KeyUp(sender, e)
         End If
     End Sub
