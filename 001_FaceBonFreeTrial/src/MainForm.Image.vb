@@ -234,22 +234,22 @@ Partial Public Class MainForm
 #End Region
 #Region "Process"
     Private Sub ApplyImage()
-        Dim ImageFilter As T_ImageProcess
-        ImageFilter.Ev = P_image.Ev
-        ImageFilter.WhiteBalance = P_image.WhiteBalance
-        ImageFilter.SkinLevel = P_image.SkinLevel
-        ImageFilter.CleanHighLight = P_image.CleanHighLight
-        ImageFilter.KeepPore = P_image.KeepPore
-        ImageFilter.CleanPoint = P_image.CleanPoint
-        ImageFilter.BlurLevel = P_image.BlurLevel
-        ImageFilter.BeginFilterLevel = P_image.BeginFilterLevel
-        ImageFilter.FilterLevel = P_image.FilterLevel
-        ImageFilter.SharpLevel = P_image.SharpLevel
+        Dim ImageProcess As T_ImageProcess
+        ImageProcess.Ev = P_image.Ev
+        ImageProcess.WhiteBalance = P_image.WhiteBalance
+        ImageProcess.SkinLevel = P_image.SkinLevel
+        ImageProcess.CleanHighLight = P_image.CleanHighLight
+        ImageProcess.KeepPore = P_image.KeepPore
+        ImageProcess.CleanPoint = P_image.CleanPoint
+        ImageProcess.BlurLevel = P_image.BlurLevel
+        ImageProcess.BeginFilterLevel = P_image.BeginFilterLevel
+        ImageProcess.FilterLevel = P_image.FilterLevel
+        ImageProcess.SharpLevel = P_image.SharpLevel
         ' The combo size is applied first, then ImageResize with a 640 bound, and ImageColor works
         ' on that result.
         P_image.ImageSourceSmall = ResizeWithComboBox(P_image.ImageSource)
         P_image.ImageSourceSmall = ImageResize(P_image.ImageSourceSmall, 640, 640, False, InterpolationMode.HighQualityBicubic)
-        P_image.ImageOut = ImageColor(P_image.ImageSourceSmall, ImageFilter, True)
+        P_image.ImageOut = ImageColor(P_image.ImageSourceSmall, ImageProcess, True)
     End Sub
 
     ''' <summary>
