@@ -14,16 +14,12 @@ Partial Public Class MainForm
     ''' must match it and OpenFile.
     ''' </summary>
     Private Sub SetComboBoxResize()
-        Dim w As Integer
-        Dim h As Integer
         Dim r As Double
         Dim xw As Integer
         Dim xh As Integer
         ComboBoxResize.Items.Clear()
-        w = P_image.ImageSource.Width
-        h = P_image.ImageSource.Height
-        xw = w
-        xh = h
+        xw = P_image.ImageSource.Width
+        xh = P_image.ImageSource.Height
         ' Gets the "not activated" suffix when either side exceeds 640.
         If (xw < 641) And (xh < 641) Then
             ComboBoxResize.Items.Add(UIResMgr.GetString("MainFormResizeOriginal") & " (" & xw & "x" & xh & ")")
@@ -275,7 +271,6 @@ Partial Public Class MainForm
         w = bm_temp.Width
         h = bm_temp.Height
 
-        Dim w0, h0, iw0, ih0 As Integer
         Dim t_Expose As Double '曝光调整
         Dim HightLight As Single '高光调整
         Dim CorrectSkinColorLevel As Integer
@@ -283,8 +278,6 @@ Partial Public Class MainForm
         t_Expose = 0
         HightLight = 1.6666666
 
-        w0 = bm_source.Width '工作空间
-        h0 = bm_source.Height
         CorrectSkinColorLevel = 0 '肤色补偿，
         If ImageProcess.KeepPore Then CorrectSkinColorLevel = 13
 
