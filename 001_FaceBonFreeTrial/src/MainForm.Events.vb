@@ -21,9 +21,9 @@ Partial Public Class MainForm
         Dim P_Height As Integer = BitmapIn.Height - 1
 
         If FilterLevel > 0 Then
-            Dim lu(P_Width, P_Height) As Integer
-            Dim lv(P_Width, P_Height) As Integer
-            Dim L(P_Width, P_Height) As Integer
+            Dim Red(P_Width, P_Height) As Integer
+            Dim Green(P_Width, P_Height) As Integer
+            Dim Blue(P_Width, P_Height) As Integer
 
             Dim IMWidth, IMHeight As Integer
             ' Half size, rounded up. For example, a width of 101 gives Floor(50.5 + 0.5) = 51, and
@@ -53,9 +53,9 @@ Partial Public Class MainForm
                     c0 = BitmapIn.GetPixel(i, j)
                     ' The residuals are signed and can be negative, which is why they are held in
                     ' Integer arrays rather than Color.
-                    lu(i, j) = CInt(c0.R) - c1.R
-                    lv(i, j) = CInt(c0.G) - c1.G
-                    L(i, j) = CInt(c0.B) - c1.B
+                    Red(i, j) = CInt(c0.R) - c1.R
+                    Green(i, j) = CInt(c0.G) - c1.G
+                    Blue(i, j) = CInt(c0.B) - c1.B
                 Next j
             Next i
 
@@ -72,18 +72,18 @@ Partial Public Class MainForm
             For i = 0 To P_Width
                 For j = 0 To P_Height
                     c1 = BitMapSmall.GetPixel(i, j)
-                    lu(i, j) = lu(i, j) + c1.R
-                    lv(i, j) = lv(i, j) + c1.G
-                    L(i, j) = L(i, j) + c1.B
+                    Red(i, j) = Red(i, j) + c1.R
+                    Green(i, j) = Green(i, j) + c1.G
+                    Blue(i, j) = Blue(i, j) + c1.B
                     ' Low-pass plus residual can leave 0..255, so each channel is clamped before
                     ' SetPixel.
-                    If lu(i, j) > 255 Then lu(i, j) = 255
-                    If lv(i, j) > 255 Then lv(i, j) = 255
-                    If L(i, j) > 255 Then L(i, j) = 255
-                    If lu(i, j) < 0 Then lu(i, j) = 0
-                    If lv(i, j) < 0 Then lv(i, j) = 0
-                    If L(i, j) < 0 Then L(i, j) = 0
-                    BitmapIn.SetPixel(i, j, Color.FromArgb(lu(i, j), lv(i, j), L(i, j)))
+                    If Red(i, j) > 255 Then Red(i, j) = 255
+                    If Green(i, j) > 255 Then Green(i, j) = 255
+                    If Blue(i, j) > 255 Then Blue(i, j) = 255
+                    If Red(i, j) < 0 Then Red(i, j) = 0
+                    If Green(i, j) < 0 Then Green(i, j) = 0
+                    If Blue(i, j) < 0 Then Blue(i, j) = 0
+                    BitmapIn.SetPixel(i, j, Color.FromArgb(Red(i, j), Green(i, j), Blue(i, j)))
                 Next j
             Next i
             BitMapSmall.Dispose()
@@ -97,25 +97,25 @@ Partial Public Class MainForm
         If BeginLevel >= FilterLevel Then
             Dim BitMapOut As New Bitmap(P_Width + 1, P_Height + 1)
             Dim cb As Color
-            Dim n, n1, c0, pn As Integer
-            Dim su, sv, L, sn1 As Integer
-            Dim L1 As Integer
-            Dim v0, L0, sn As Integer
+            Dim RedCount, GreenCount, Red, BlueCount As Integer
+            Dim BrightRedSum, BrightGreenSum, BrightBlueSum, BrightGreenCount As Integer
+            Dim BrightBlueCount As Integer
+            Dim Green, Blue, BrightRedCount As Integer
             Dim w1, w2 As Integer
             For i = 0 To P_Width
                 For j = 0 To P_Height
-                    c0 = 0
-                    su = 0
-                    n = 0
-                    sn = 0
-                    v0 = 0
-                    sv = 0
-                    n1 = 0
-                    sn1 = 0
-                    L0 = 0
-                    L = 0
-                    L1 = 0
-                    pn = 0
+                    Red = 0
+                    BrightRedSum = 0
+                    RedCount = 0
+                    BrightRedCount = 0
+                    Green = 0
+                    BrightGreenSum = 0
+                    GreenCount = 0
+                    BrightGreenCount = 0
+                    Blue = 0
+                    BrightBlueSum = 0
+                    BrightBlueCount = 0
+                    BlueCount = 0
 
                     cb = BitmapIn.GetPixel(i, j)
 
@@ -138,35 +138,35 @@ Partial Public Class MainForm
                                 ' the centre, per channel, are averaged. The centre differs by 0,
                                 ' so it counts whenever BlurLevel > 0.
                                 If Abs(CInt(c.R) - cb.R) < BlurLevel Then
-                                    c0 = c0 + c.R
-                                    n = n + 1
+                                    Red = Red + c.R
+                                    RedCount = RedCount + 1
                                 End If
 
                                 ' Counts samples more than 5 brighter than the centre. The centre
                                 ' never qualifies, so at most 20 of the 21 samples can.
                                 If CInt(c.R) - cb.R > 5 Then
-                                    su = su + c.R
-                                    sn = sn + 1
+                                    BrightRedSum = BrightRedSum + c.R
+                                    BrightRedCount = BrightRedCount + 1
                                 End If
 
                                 If Abs(CInt(c.G) - cb.G) < BlurLevel Then
-                                    v0 = v0 + c.G
-                                    n1 = n1 + 1
+                                    Green = Green + c.G
+                                    GreenCount = GreenCount + 1
                                 End If
 
                                 If CInt(c.G) - cb.G > 5 Then
-                                    sv = sv + c.G
-                                    sn1 = sn1 + 1
+                                    BrightGreenSum = BrightGreenSum + c.G
+                                    BrightGreenCount = BrightGreenCount + 1
                                 End If
 
                                 If Abs(CInt(c.B) - cb.B) < BlurLevel Then
-                                    L0 = L0 + c.B
-                                    pn = pn + 1
+                                    Blue = Blue + c.B
+                                    BlueCount = BlueCount + 1
                                 End If
 
                                 If CInt(c.B) - cb.B > 5 Then
-                                    L = L + c.B
-                                    L1 = L1 + 1
+                                    BrightBlueSum = BrightBlueSum + c.B
+                                    BrightBlueCount = BrightBlueCount + 1
                                 End If
                             End If
                         Next w2
@@ -176,31 +176,31 @@ Partial Public Class MainForm
                     ' isolated dark spot and replaced by the mean of the brighter samples, unless
                     ' KeepPoint is set. Each channel decides independently. "/" gives a Double
                     ' that is rounded when stored in the Integer.
-                    If sn < 19 Or KeepPoint Then
-                        c0 = c0 / n
+                    If BrightRedCount < 19 Or KeepPoint Then
+                        Red = Red / RedCount
                     Else
-                        c0 = su / sn
+                        Red = BrightRedSum / BrightRedCount
                     End If
 
-                    If sn1 < 19 Or KeepPoint Then
-                        v0 = v0 / n1
+                    If BrightGreenCount < 19 Or KeepPoint Then
+                        Green = Green / GreenCount
                     Else
-                        v0 = sv / sn1
+                        Green = BrightGreenSum / BrightGreenCount
                     End If
 
-                    If L1 < 19 Or KeepPoint Then
-                        L0 = L0 / pn
+                    If BrightBlueCount < 19 Or KeepPoint Then
+                        Blue = Blue / BlueCount
                     Else
-                        L0 = L / L1
+                        Blue = BrightBlueSum / BrightBlueCount
                     End If
 
-                    If c0 > 255 Then c0 = 255
-                    If v0 > 255 Then v0 = 255
-                    If L0 > 255 Then L0 = 255
-                    If c0 < 0 Then c0 = 0
-                    If v0 < 0 Then v0 = 0
-                    If L0 < 0 Then L0 = 0
-                    BitMapOut.SetPixel(i, j, Color.FromArgb(c0, v0, L0))
+                    If Red > 255 Then Red = 255
+                    If Green > 255 Then Green = 255
+                    If Blue > 255 Then Blue = 255
+                    If Red < 0 Then Red = 0
+                    If Green < 0 Then Green = 0
+                    If Blue < 0 Then Blue = 0
+                    BitMapOut.SetPixel(i, j, Color.FromArgb(Red, Green, Blue))
                 Next j
             Next i
             ImageFilter = BitMapOut
