@@ -66,13 +66,13 @@ Partial Public Class StartForm
 
         Try
             If CMDOpenFileNames.Length > 0 Then
-                Dim Temp As String
+                Dim FileExt As String
                 Dim FI As System.IO.FileInfo
-                Temp = LCase(GetFileNameInfo(CMDOpenFileNames(0)).FileExt)
+                FileExt = LCase(GetFileNameInfo(CMDOpenFileNames(0)).FileExt)
 
                 ' Only these lowercase extensions of an existing file are passed on. Anything
                 ' else, or any exception, leaves MainForm with no file.
-                If Temp = "jpg" Or Temp = "tif" Or Temp = "jpeg" Or Temp = "bmp" Or Temp = "gif" Or Temp = "png" Or Temp = "tiff" Then
+                If FileExt = "jpg" Or FileExt = "tif" Or FileExt = "jpeg" Or FileExt = "bmp" Or FileExt = "gif" Or FileExt = "png" Or FileExt = "tiff" Then
                     FI = New System.IO.FileInfo(CMDOpenFileNames(0))
                     If FI.Exists = True Then
                         Me.MainForm.CMDOpenFileName = CMDOpenFileNames(0)
