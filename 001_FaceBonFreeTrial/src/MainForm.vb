@@ -79,7 +79,7 @@ Partial Public Class MainForm
 
 #End Region
 
-#Region "  UI Text  "
+#Region "  Controls  "
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Private WithEvents ButtonExit As System.Windows.Forms.Button
     Private WithEvents ButtonOpen As System.Windows.Forms.Button
