@@ -272,11 +272,11 @@ Partial Public Class MainForm
         h = bm_temp.Height
 
         Dim t_Expose As Double '曝光调整
-        Dim HightLight As Single '高光调整
+        Dim HighLight As Single '高光调整
         Dim CorrectSkinColorLevel As Integer
 
         t_Expose = 0
-        HightLight = 1.6666666
+        HighLight = 1.6666666
 
         CorrectSkinColorLevel = 0 '肤色补偿，
         If ImageProcess.KeepPore Then CorrectSkinColorLevel = 13
@@ -330,16 +330,16 @@ Partial Public Class MainForm
                         Else
                             YUVColor.Y = (Array1(i, j) * (100 - t_h) + YUVColor.Y * (t_h - 90)) * 0.1
                         End If
-                        If HightLight <> 0 Then
-                            ' Adds up to HightLight × 5 ≈ 8.33 times log10(201 − 2 × t_h), peaking
+                        If HighLight <> 0 Then
+                            ' Adds up to HighLight × 5 ≈ 8.33 times log10(201 − 2 × t_h), peaking
                             ' at Y 162.5; at t_h 50 that is about 16.7. This must stay before t_h
                             ' is reused for chroma magnitude.
-                            YUVColor.Y = YUVColor.Y + Math.Sin((YUVColor.Y - 35) * t_Pi_In_255) * HightLight * 5 * Math.Log10(201 - t_h * 2)
+                            YUVColor.Y = YUVColor.Y + Math.Sin((YUVColor.Y - 35) * t_Pi_In_255) * HighLight * 5 * Math.Log10(201 - t_h * 2)
                             t_h = Math.Sqrt(YUVColor.V * YUVColor.V + YUVColor.U * YUVColor.U)
-                            ' Divides U by at most 1 + 0.2 × HightLight ≈ 1.33 and V by at most ≈
+                            ' Divides U by at most 1 + 0.2 × HighLight ≈ 1.33 and V by at most ≈
                             ' 1.23. Both peak at a chroma magnitude of 127.5.
-                            YUVColor.U = YUVColor.U / (Math.Sin(t_h * t_Pi_In_255) * HightLight * 0.2 + 1)
-                            YUVColor.V = YUVColor.V / (Math.Sin(t_h * t_Pi_In_255) * HightLight * 0.14 + 1)
+                            YUVColor.U = YUVColor.U / (Math.Sin(t_h * t_Pi_In_255) * HighLight * 0.2 + 1)
+                            YUVColor.V = YUVColor.V / (Math.Sin(t_h * t_Pi_In_255) * HighLight * 0.14 + 1)
                         End If
                         t_r = ColorYUVToRGB(YUVColor).R
                         t_g = ColorYUVToRGB(YUVColor).G
@@ -586,7 +586,7 @@ Partial Public Class MainForm
                     Array3(i, j) = count_i - temp_i
                 Next
             Next
-            Dim arr_Bulr As Double
+            Dim arr_Blur As Double
             For i = 0 To px_w
                 For j = 0 To px_h
 
@@ -597,28 +597,28 @@ Partial Public Class MainForm
                     ' detail is kept whole.
                     If Math.Abs(Array2(i, j)) < BlurLevel Then
                         If Math.Abs(Array2(i, j)) > BlurLowLevel Then
-                            arr_Bulr = Math.Sign(Array2(i, j)) * BlurLowLevel
+                            arr_Blur = Math.Sign(Array2(i, j)) * BlurLowLevel
                         Else
-                            arr_Bulr = Array2(i, j)
+                            arr_Blur = Array2(i, j)
                         End If
                     ElseIf Math.Abs(Array2(i, j)) < (BlurLevel * 4) Then
                         If Array2(i, j) > 0 Then
-                            arr_Bulr = (Array2(i, j) * _
+                            arr_Blur = (Array2(i, j) * _
                               ((Array2(i, j) - BlurLevel)) + _
                             BlurLowLevel * ((BlurLevel * 4) - Array2(i, j))) / (BlurLevel * 4)
                         Else
-                            arr_Bulr = (Array2(i, j) * _
+                            arr_Blur = (Array2(i, j) * _
                                          ((-Array2(i, j) - BlurLevel)) - _
                             BlurLowLevel * ((BlurLevel * 4) + Array2(i, j))) / (BlurLevel * 4)
 
                         End If
                     Else
-                        arr_Bulr = Array2(i, j)
+                        arr_Blur = Array2(i, j)
                     End If
                     ' A bright pixel with modest detail becomes the negated neighbour mean. The
                     ' threshold depends on BlurLevel: 30 gives 255 − 30 × sin(0.3π) × 2 ≈ 206.5,
                     ' and 20 gives ≈ 231.5.
-                    If (CleanHighLight) And (Math.Abs(arr_Bulr) < 5 * BlurLevel) And (Math.Abs(ColorArray(i, j)) > (255 - BlurLevel * Math.Sin(BlurLevel * t_Pi_In_100) * 2)) Then
+                    If (CleanHighLight) And (Math.Abs(arr_Blur) < 5 * BlurLevel) And (Math.Abs(ColorArray(i, j)) > (255 - BlurLevel * Math.Sin(BlurLevel * t_Pi_In_100) * 2)) Then
                         ColorArray(i, j) = -Array3(i, j) * 0.125
 
                     Else
@@ -628,24 +628,24 @@ Partial Public Class MainForm
                         ' the top level can sharpen.
                         If SharpLevel <> 0 Then
                             If SharpLevel < 0 Then
-                                arr_Bulr = arr_Bulr * (2 ^ (SharpLevel * 0.1))
+                                arr_Blur = arr_Blur * (2 ^ (SharpLevel * 0.1))
                             Else
-                                arr_Bulr = Math.Sin(Math.Atan(arr_Bulr / 180) * Math.PI / 1.38) * (SharpLevel * 20) + arr_Bulr
+                                arr_Blur = Math.Sin(Math.Atan(arr_Blur / 180) * Math.PI / 1.38) * (SharpLevel * 20) + arr_Blur
                             End If
                         End If
-                        ' If arr_Bulr equals Array2, this gives back the centre unchanged; if
-                        ' arr_Bulr is 0, it gives the neighbour mean. The result takes the sign of
+                        ' If arr_Blur equals Array2, this gives back the centre unchanged; if
+                        ' arr_Blur is 0, it gives the neighbour mean. The result takes the sign of
                         ' ColorArray(i, j), so negative replacement marks survive with a smoothed
                         ' magnitude.
                         If ColorArray(i, j) > 0 Then
-                            arr_Bulr = (Array3(i, j) - arr_Bulr) * 0.125
+                            arr_Blur = (Array3(i, j) - arr_Blur) * 0.125
                         Else
-                            arr_Bulr = (arr_Bulr - Array3(i, j)) * 0.125
+                            arr_Blur = (arr_Blur - Array3(i, j)) * 0.125
 
                         End If
 
 
-                        ColorArray(i, j) = arr_Bulr
+                        ColorArray(i, j) = arr_Blur
 
 
                     End If
