@@ -2,7 +2,8 @@ Imports System.Diagnostics
 Imports System.IO
 
 ''' <summary>
-''' Jobs that end their process with End, run in a process of their own.
+''' Closing MainForm and running OpenURL end their process with End, so they run in a process of
+''' their own.
 ''' </summary>
 Public Class ProcessTests
 
